@@ -437,40 +437,31 @@ Public Class QueryTests
         Assert.Equal({c.Hhl}, Column(New hlldetailsTableAdapter().GetDataBy1(status), "names"))
     End Sub
 
-    ' ---- ID cards: in each barangay a card not printed yet (''), a printed one ('Y'), and one of another barangay
+    ' ---- ID cards: in each barangay a card not printed yet (''), a printed one ('Y'), and one of another barangay,
+    ' each of the BCC, PCC, HHL or member of a chain recorded in that barangay
 
-    Private Shared Function Cards(idColumn As String, insertOwner As Func(Of String, String, Integer)) As String
+    Private Shared Function Cards(idColumn As String, ownerId As Func(Of Chain, Integer)) As String
         Dim barangay = Db.Token()
         For Each card In {("N", barangay, ""), ("Y", barangay, "Y"), ("X", barangay & "x", "")}
-            Dim owner = "o" & Db.Token()
-            Dim ownerId = insertOwner(owner, card.Item2)
-            Db.Exec("INSERT INTO idcardrecor (cardno, " & idColumn & ", printed) VALUES (@p0, @p1, @p2)", card.Item1 & barangay, ownerId, card.Item3)
+            Db.Exec("INSERT INTO idcardrecor (cardno, " & idColumn & ", printed) VALUES (@p0, @p1, @p2)", card.Item1 & barangay, ownerId(Record(card.Item2)), card.Item3)
         Next
         Return barangay
     End Function
 
-    Private Shared Function Bcc(name As String, barangay As String) As Integer
-        Dim adapter As New bccTableAdapter()
-        adapter.Insert(name, "Purok 1", barangay, "", "", "active", "0001A", "B-1", 1)
-        Return Id(adapter.GetData(), "names", name)
+    Private Shared Function Bcc(c As Chain) As Integer
+        Return Id(New bccTableAdapter().GetData(), "names", c.Bcc)
     End Function
 
-    Private Shared Function Pcc(name As String, barangay As String) As Integer
-        Dim adapter As New pcoTableAdapter()
-        adapter.Insert(name, "Purok 1", barangay, "b", "", "", "active", "0002A", "P-1", 1)
-        Return Id(adapter.GetData(), "names", name)
+    Private Shared Function Pcc(c As Chain) As Integer
+        Return Id(New pcoTableAdapter().GetData(), "names", c.Pcc)
     End Function
 
-    Private Shared Function Hhl(name As String, barangay As String) As Integer
-        Dim adapter As New hhlTableAdapter()
-        adapter.Insert(name, "Purok 1", barangay, "p", "", "", "active", "0003A")
-        Return Id(adapter.GetData(), "names", name)
+    Private Shared Function Hhl(c As Chain) As Integer
+        Return Id(New hhlTableAdapter().GetData(), "names", c.Hhl)
     End Function
 
-    Private Shared Function Member(name As String, barangay As String) As Integer
-        Dim adapter As New full_data_entryTableAdapter()
-        adapter.Insert(1, name, "Purok 1", "1980-03-04", "M", "0004A", barangay, "Butuan", "Agusan", "active", "h", Nothing)
-        Return Id(adapter.GetDataBy1(barangay), "name", name)
+    Private Shared Function Member(c As Chain) As Integer
+        Return Id(New full_data_entryTableAdapter().GetDataBy1(c.Barangay), "name", c.Member)
     End Function
 
     Private Shared Sub AssertCards(Of TRow As DataRow)(table As DataTable, barangay As String, ParamArray expected As String())
