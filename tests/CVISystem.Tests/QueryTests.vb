@@ -219,16 +219,16 @@ Public Class QueryTests
         Assert.Equal(2L, CLng(row("Expr1")))
     End Sub
 
-    ' The given SQL pairs each leader with every member who is not under that leader (join on <>).
     <Fact>
-    Public Sub LeadersPairedWithTheMembersNotUnderThem()
-        Dim c = Record(), other = Record()
+    Public Sub LeadersWithoutMembers()
+        Dim c = Record()
+        Dim lone = "h" & Db.Token()
+        Call New hhlTableAdapter().Insert(lone, c.Purok, c.Barangay, c.Pcc, "", "0919", "active", "0003A")
         Dim ds = Loose()
         Call New DataTable1TableAdapter().FillByLeadersnoMem(ds.DataTable1)
-        Dim pairs = ds.DataTable1.Rows.Cast(Of DataRow).Where(Function(r) Not r.IsNull("name")).Select(Function(r) CStr(r("names")) & ">" & CStr(r("name"))).ToList()
-        Assert.Contains(c.Hhl & ">" & other.Member, pairs)
-        Assert.Contains(other.Hhl & ">" & c.Member, pairs)
-        Assert.DoesNotContain(c.Hhl & ">" & c.Member, pairs)
+        Dim leaders = Column(ds.DataTable1, "names")
+        Assert.Single(leaders.Where(Function(n) n = lone))
+        Assert.DoesNotContain(c.Hhl, leaders)
     End Sub
 
     <Fact>
