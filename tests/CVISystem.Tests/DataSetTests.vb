@@ -1,4 +1,4 @@
-' The typed DataSet quabeFen in memory: jobs D1-D5.
+' The typed DataSet quabeFen in memory: its tables, rows, row events, XML and copies.
 Public Class DataSetTests
 
     Private Shared ReadOnly TableNames As String() = {"full_data", "full_data_entry", "bcc", "hhl", "pco", "purok",
